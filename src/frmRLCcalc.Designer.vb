@@ -1312,7 +1312,7 @@ Partial Class frmRLCcalc
         Me.MainMenuStrip = Me.mnuMain
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Name = "frmRLCcalc"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "FENVEVIK R-L-C Calculator"
         Me.mnuMain.ResumeLayout(False)
         Me.mnuMain.PerformLayout()

@@ -55,9 +55,8 @@ Public Class frmRLCcalc
                     btnSeriesResonance.BackColor = Color.LightGray
                     btnParallelResonance.BackColor = Color.PaleTurquoise
                 Case Else
-                    ' Only the stored value changes here; the button colours and result labels are
-                    ' reset the same way as in the other branches.
-                    propZCircuitType = ""
+                    ' Any unknown value is stored as "", as for the impedance circuit type.
+                    propFCircuitType = ""
                     btnSeriesResonance.BackColor = Color.LightGray
                     btnParallelResonance.BackColor = Color.LightGray
             End Select
@@ -193,11 +192,11 @@ Public Class frmRLCcalc
         lblInductiveReactance.Text = FormatImpedance(X_L)
     End Sub
 
-    Private Sub C_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtX_C.TextChanged, cboX_C_Units.SelectedIndexChanged
+    Private Sub C_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtX_C.TextChanged, cboX_C_Units.SelectedIndexChanged, txtX_FC.TextChanged, cboX_FC_Units.SelectedIndexChanged
         lblCapacitiveReactance.Text = ""
     End Sub
 
-    Private Sub L_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtX_L.TextChanged, cboX_L_Units.SelectedIndexChanged
+    Private Sub L_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtX_L.TextChanged, cboX_L_Units.SelectedIndexChanged, txtX_FL.TextChanged, cboX_FL_Units.SelectedIndexChanged
         lblInductiveReactance.Text = ""
     End Sub
 
