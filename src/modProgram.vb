@@ -24,9 +24,10 @@ Module modProgram
     End Sub
 
     Public Sub InitializeProgramInfo(ByVal intVersionFields As Integer)
-        ' Read the program info from the assembly. intVersionFields is how many fields of the
-        ' version are shown: 3 gives "1.0.0".
-        With My.Application.Info
+        ' Read the program info from the program's own assembly (My.Application.Info would read
+        ' the entry assembly, which is the host's when a host loads the program). intVersionFields
+        ' is how many fields of the version are shown: 3 gives "1.0.0".
+        With New ApplicationServices.AssemblyInfo(Reflection.Assembly.GetExecutingAssembly())
             MyProduct = .ProductName
             MyVersion = .Version.ToString(intVersionFields)
             MyCopyright = .Copyright

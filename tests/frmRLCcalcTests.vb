@@ -6,6 +6,13 @@ Public Class frmRLCcalcTests
 
 #Region "   Helpers"
 
+    Public Sub New()
+        ' Windows of earlier tests are finalized now, while no window is being made: under Mono,
+        ' libgdiplus fonts freed by the finalizer thread beside fonts being made can corrupt its heap.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+    End Sub
+
     ' Answers the first window of type T once it shows, as a user would.
     Private Shared Function WhenShown(Of T As Form)(ByVal answer As Action(Of T)) As Timer
         Dim tmr As New Timer With {.Interval = 50}
@@ -31,11 +38,10 @@ Public Class frmRLCcalcTests
 
     ' Lets the main window's timer run, which enables or disables the Calculate buttons.
     Private Shared Sub Settle()
-        Dim dtmEnd As Date = Now.AddMilliseconds(300)
-        Do While Now < dtmEnd
+        For intPass As Integer = 1 To 30
             Application.DoEvents()
             Threading.Thread.Sleep(10)
-        Loop
+        Next
     End Sub
 
     Private Shared Sub Enter(ByVal txt As TextBox, ByVal strValue As String, ByVal cbo As ComboBox, ByVal strUnits As String)
@@ -161,10 +167,10 @@ Public Class frmRLCcalcTests
         Dim other As New frmHelp
         other.Show()
         frm.mnuExit.PerformClick()
+        Application.DoEvents()          'Takes the quit message that Application.Exit posts, as a message loop would.
         Assert.True(frm.IsDisposed)
         Assert.True(other.IsDisposed)
         Assert.True(ExitInProgress)
-        Application.DoEvents()          'Takes the quit message that Application.Exit posts, as a message loop would.
     End Sub
 
     <Fact>
@@ -173,6 +179,7 @@ Public Class frmRLCcalcTests
         Dim frm As frmRLCcalc = StartProgram()
         frm.Location = New Point(210, 130)
         frm.Close()
+        Application.DoEvents()
         frm = StartProgram()
         Assert.Equal(New Point(210, 130), frm.Location)
         ' The exit process has run: a second closing saves nothing.
