@@ -308,9 +308,8 @@ Public Class frmRLCcalcTests
     <Fact>
     Public Sub ParallelResonance_1mHAnd1uFWith10Ohms_QIsROverX()
         Using frm As frmRLCcalc = StartProgram()
-            frm.tabMain.SelectedTab = frm.pageResonantFrequency
-            frm.btnParallelResonance.PerformClick()
             EnterResonance(frm, "1", "mH", "1", "uF")
+            frm.btnParallelResonance.PerformClick()
             Click(frm.btnCalulateResonance)
             Assert.Equal("5.033 kHz", frm.lblResonantFrequency.Text)
             Assert.Equal("0.316228", frm.lblQ.Text)

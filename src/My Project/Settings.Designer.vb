@@ -1,6 +1,7 @@
 Namespace My
 
-    ' The program's settings (My.Settings). The values themselves are in app.config.
+    ' The program's settings (My.Settings). app.config holds DonationURL; WindowPosition's default is
+    ' only here, as under Mono a userSettings section in app.config keeps it from being saved.
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
 
