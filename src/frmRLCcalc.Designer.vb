@@ -199,7 +199,7 @@ Partial Class frmRLCcalc
         'mnuExit
         '
         Me.mnuExit.Name = "mnuExit"
-        Me.mnuExit.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.mnuExit.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.F4), System.Windows.Forms.Keys)
         Me.mnuExit.Size = New System.Drawing.Size(133, 22)
         Me.mnuExit.Text = "Exit"
         '

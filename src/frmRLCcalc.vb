@@ -511,7 +511,12 @@ Public Class frmRLCcalc
     Private Sub CalculateParallelImpedance(ByVal F As Double, ByVal R As Double, ByVal L As Double, ByVal C As Double, ByRef Z As Double, ByRef Za As Double, ByRef Y As Double, ByRef Ya As Double)
         Dim Yr, Yl, Yc, Yx As Double
 
-        Yr = 1 / R
+        ' A resistance of 0 (left blank) leaves the resistor branch out, as for the inductor below.
+        If R = 0 Then
+            Yr = 0
+        Else
+            Yr = 1 / R
+        End If
         Yc = 2 * Math.PI * F * C
         ' An inductance of 0 leaves the inductor branch out, so Yl is 0 rather than a divide by
         ' zero. Inductive susceptance is negative and capacitive is positive.

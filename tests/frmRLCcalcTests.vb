@@ -164,6 +164,11 @@ Public Class frmRLCcalcTests
     Public Sub ExitMenu_ClosesEveryWindowAndEndsTheProgram()
         ExitInProgress = False
         Dim frm As frmRLCcalc = StartProgram()
+        ' Ctrl+X pressed in a value box is left to the box to cut with: it is not a shortcut for Exit.
+        Dim ProcessCmdKey As Reflection.MethodInfo = GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim args() As Object = {Message.Create(frm.txtX_C.Handle, &H100, New IntPtr(Keys.X), IntPtr.Zero), Keys.Control Or Keys.X}
+        Assert.False(ProcessCmdKey.Invoke(frm.txtX_C, args))
+        Assert.False(frm.IsDisposed)
         Dim other As New frmHelp
         other.Show()
         frm.mnuExit.PerformClick()
@@ -254,13 +259,14 @@ Public Class frmRLCcalcTests
     End Sub
 
     ' R 100 ohms, C 1 uF at 1 kHz: G = 0.01, BC = 0.0062832, and with L 10 mH BL = -0.0159155.
-    ' A blank L leaves the inductor out.
+    ' A blank L leaves the inductor out, and a blank R the resistor.
     <Theory>
-    <InlineData("10", "72.022 ohms", "43.9 degrees", "13.885 millisiemens", "-43.9 degrees")>
-    <InlineData("", "84.673 ohms", "-32.1 degrees", "11.81 millisiemens", "32.1 degrees")>
-    Public Sub ParallelImpedance_100Ohms1uFAnd10mHOrNoInductorAt1kHz(ByVal strL As String, ByVal strZ As String, ByVal strZa As String, ByVal strY As String, ByVal strYa As String)
+    <InlineData("100", "10", "72.022 ohms", "43.9 degrees", "13.885 millisiemens", "-43.9 degrees")>
+    <InlineData("100", "", "84.673 ohms", "-32.1 degrees", "11.81 millisiemens", "32.1 degrees")>
+    <InlineData("", "10", "103.817 ohms", "90.0 degrees", "9.632 millisiemens", "-90.0 degrees")>
+    Public Sub ParallelImpedance_100Ohms1uFAnd10mHOrNoInductorOrNoResistorAt1kHz(ByVal strR As String, ByVal strL As String, ByVal strZ As String, ByVal strZa As String, ByVal strY As String, ByVal strYa As String)
         Using frm As frmRLCcalc = StartProgram()
-            EnterImpedance(frm, "100", "Ohms", strL, "1")
+            EnterImpedance(frm, strR, "Ohms", strL, "1")
             frm.btnParallelImpedance.PerformClick()
             Click(frm.btnCalculateImpedance)
             Assert.Equal(strZ, frm.lblImpedance.Text)
