@@ -47,7 +47,7 @@ Partial Class frmHelp
             "IMPEDANCE" & vbCrLf & _
             "Click Series Circuit or Parallel Circuit; the chosen one is highlighted. " & _
             "Calculate needs only a frequency: a blank resistance, capacitance or inductance counts as 0, " & _
-            "and a capacitance of 0 (series) or an inductance of 0 (parallel) leaves that part out. " & _
+            "and a capacitance of 0 (series) or a resistance or inductance of 0 (parallel) leaves that part out. " & _
             "The impedance is shown in ohms, kilohms or megohms, and the admittance in nanosiemens, microsiemens, millisiemens or siemens, each with its angle in degrees." & vbCrLf & vbCrLf & _
             "RESONANT FREQUENCY & Q" & vbCrLf & _
             "Click Series Circuit or Parallel Circuit. Calculate needs an inductance and a capacitance, and for a parallel circuit a resistance too. " & _
