@@ -253,24 +253,24 @@ Public Class frmRLCcalc
 #Region "   Resonant Frequency Tab Event Handlers"
 
     Private Sub btnCalulateResonance_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCalulateResonance.Click
-        Dim X_L, X_C, Z_R, F, Q As Double
+        Dim L, C, R, F, Q As Double
 
-        Z_R = Val(txtRF_R.Text) * ResistanceUnits(cboRF_R_Units.Text)
-        X_L = Val(txtRF_L.Text) * InductanceUnits(cboRF_L_Units.Text)
-        X_C = Val(txtRF_C.Text) * CapacitanceUnits(cboRF_C_Units.Text)
+        R = Val(txtRF_R.Text) * ResistanceUnits(cboRF_R_Units.Text)
+        L = Val(txtRF_L.Text) * InductanceUnits(cboRF_L_Units.Text)
+        C = Val(txtRF_C.Text) * CapacitanceUnits(cboRF_C_Units.Text)
         ' F = 1 / (2π√(LC)), using the unit-scaled inductance and capacitance. Example: 1 mH and 1
         ' uF give √(1e-9) = 3.162e-5, so F ≈ 5,033 Hz.
-        F = 1 / (2 * Math.PI * Math.Sqrt(X_L * X_C))
+        F = 1 / (2 * Math.PI * Math.Sqrt(L * C))
         ' Inductive reactance at resonance, which equals √(L/C). For the example above it is 31.62
         ' ohms.
-        Dim X As Double = 2 * Math.PI * F * X_L
+        Dim X As Double = 2 * Math.PI * F * L
         ' Series Q = X / R and parallel Q = R / X. With X = 31.62 and R = 10 ohms, series Q =
         ' 3.162 and parallel Q = 0.316.
         Select Case Me.ResonantCircuitType
             Case SERIES_CIRCUIT
-                Q = X / Z_R
+                Q = X / R
             Case PARALLEL_CIRCUIT
-                Q = Z_R / X
+                Q = R / X
         End Select
         lblResonantFrequency.Text = FormatFrequency(F)
         ' Q is shown with up to six decimal places and thousands separators.
